@@ -16,6 +16,7 @@ Public Class FormTests
         Using form As New WindowsApplication1.frmMain()
             form.Show()
             form.Controls("TextBox1").Focus()
+            ' &H100 is WM_KEYDOWN: a Tab key press takes the message loop's own path.
             For Each name In {"TextBox4", "TextBox2", "TextBox3"}
                 form.ActiveControl.PreProcessMessage(Message.Create(form.ActiveControl.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero))
                 Assert.Equal(name, form.ActiveControl.Name)
